@@ -38,7 +38,7 @@ Public Class Form1
     ''' <remarks></remarks>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Appended after the three designer items, so the list holds six plans, and none of these
-        ' three matches a Case below.
+        ' three matches a Case in conButton_Click.
         Dim plan() As String = New String(2) {"スタンダード", "ラグジュアリー", "コンバーチブル"}
         For I As Integer = 0 To plan.Count - 1
             planComboBox.Items.Add(plan(I))
